@@ -1,0 +1,8 @@
+Partial Friend Class frmAboutOriginal
+
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+	End Sub
+End Class
