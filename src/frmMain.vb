@@ -288,13 +288,13 @@ Partial Friend Class frmMain
 				Case 1000000000 To dblHertz
 					l_res = dblHertz / (1000# * 1000# * 1000#)
 					Return FormatNumber(l_res, 2) & " GHz"
-				Case 1048576 To 1073741823
+				Case 1000000 To 999999999
 					l_res = dblHertz / (1000# * 1000#)
 					Return FormatNumber(l_res, 2) & " MHz"
-				Case 1024 To 1048575
+				Case 1000 To 999999
 					l_res = dblHertz / (1000#)
 					Return FormatNumber(l_res, 2) & " KHz"
-				Case 0 To 1023
+				Case 0 To 999
 					l_res = dblHertz
 					Return FormatNumber(l_res, 0) & " Hz"
 				Case Else
