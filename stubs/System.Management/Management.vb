@@ -192,7 +192,8 @@ Namespace System.Management
 				If Not stat.ContainsKey(cpu) Then Continue For
 				Dim times() As Long = stat(cpu)
 				Dim idle As Long = times(3) + If(times.Length > 4, times(4), 0)
-				Dim now() As Long = {times.Sum() - idle, times.Sum()}
+				Dim all As Long = times.Sum()
+				Dim now() As Long = {all - idle, all}
 				Dim last() As Long = Nothing
 				If Not lastTimes.TryGetValue(cpu, last) Then last = {0L, 0L}
 				busy += now(0) - last(0)
