@@ -158,10 +158,14 @@ Partial Friend Class frmMain
 		mtrUsedPage.Height = CInt((100 - mintPercentUsedPage) / 100# * 185#)
 		lblUsedPage.Text = " " & CStr(mintPercentUsedPage) & "%"
 		If GetCPUNumberOfCPUs() >= 1 Then
-			' Only the first processor's load is shown on the meter.
-			Dim lpper As Integer = GetCPULoadPercentage()(0)
-			lblSpeed.Text = " " & CStr(lpper) & "%"
-			mtrSpeed.Height = CInt((100 - lpper) / 100# * 185#)
+			' Only the first processor's load is shown on the meter. When the query gives no
+			' processor, the meter keeps its last reading.
+			Dim loads() As Integer = GetCPULoadPercentage()
+			If Not loads Is Nothing Then
+				Dim lpper As Integer = loads(0)
+				lblSpeed.Text = " " & CStr(lpper) & "%"
+				mtrSpeed.Height = CInt((100 - lpper) / 100# * 185#)
+			End If
 		End If
         System.Windows.Forms.Application.DoEvents()
 	End Sub

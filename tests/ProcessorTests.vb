@@ -32,6 +32,23 @@ Public Class ProcessorTests
 	End Sub
 
 	<Fact>
+	Public Sub TickWithNoProcessorFromTheQueryKeepsTheLastLoad()
+		Dim form As frmMain = MadeUpMachine.ShowMain()
+		Try
+			Dim load As String = form.lblSpeed.Text
+			MadeUpMachine.Write("proc/cpuinfo", "")
+			MadeUpMachine.WriteMemory(8388608, 4194304, 2097152, 1048576)
+			Dim ticked As Boolean = False
+			AddHandler form.tmrUpdate.Tick, Sub() ticked = True
+			MadeUpMachine.RunUntil(Function() ticked)
+			' The memory meters move on; the processor's meter keeps its reading.
+			Assert.Equal({" 50%", load}, {form.lblUsedRam.Text, form.lblSpeed.Text})
+		Finally
+			form.Dispose()
+		End Try
+	End Sub
+
+	<Fact>
 	Public Sub FormatHertzChangesUnitAtEachEdge()
 		Dim form As New frmMain
 		Try
