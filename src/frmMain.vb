@@ -186,18 +186,18 @@ Partial Friend Class frmMain
 				Info = Item
 				System.Windows.Forms.Application.DoEvents()
 				
-				mvarCPUAddressWidth = Info.Item("AddressWidth").ToString & " bit"
-				mvarCPUDescription = Info.Item("Description").ToString
-				mvarCPUFSBSpeed = Info.Item("ExtClock").ToString & " MHz"
+				mvarCPUAddressWidth = CStr(Info.Item("AddressWidth")) & " bit"
+				mvarCPUDescription = CStr(Info.Item("Description"))
+				mvarCPUFSBSpeed = CStr(Info.Item("ExtClock")) & " MHz"
 				' WMI gives L2CacheSize in kilobytes. 256 becomes 262144 bytes, which displays as
 				' "256 KB".
 				mvarCPUL2CacheSize = FormatBytes(CULng(CDbl(Info("L2CacheSize")) * 1024#))
 				' The WMI speed values are in MHz, so they are scaled to Hz before formatting.
 				' 3400 becomes "3.40 GHz".
 				mvarCPUL2CacheSpeed = FormatHertz(CDbl(Info.Item("L2CacheSpeed")) * 1000000#)
-				mvarCPUManufacturer = Info.Item("Manufacturer").ToString
-				mvarCPUName = Info.Item("Name").ToString
-				mvarCPUSocket = Info.Item("SocketDesignation").ToString
+				mvarCPUManufacturer = CStr(Info.Item("Manufacturer"))
+				mvarCPUName = CStr(Info.Item("Name"))
+				mvarCPUSocket = CStr(Info.Item("SocketDesignation"))
 				mvarCPUSpeed = FormatHertz(CDbl(Info.Item("CurrentClockSpeed")) * 1000000#)
 				
 			Next Item
