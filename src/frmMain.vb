@@ -171,9 +171,10 @@ Partial Friend Class frmMain
 	End Sub
 	
 	Private Sub GetCPUInfo()
-		Dim Query As ManagementObjectSearcher
+		Dim Query As ManagementObjectSearcher = Nothing
 		Dim Result As SelectQuery
 		Dim Item As ManagementObject
+		Dim Items As ManagementObjectCollection = Nothing
 		Dim n As String = ""
 		
 		Try
@@ -182,7 +183,8 @@ Partial Friend Class frmMain
 			
 			' Each processor overwrites the fields, so with several processors the last one
 			' returned is what gets displayed.
-			For Each Item In Query.Get()
+			Items = Query.Get()
+			For Each Item In Items
 				Info = Item
 				System.Windows.Forms.Application.DoEvents()
 				
@@ -201,7 +203,6 @@ Partial Friend Class frmMain
 				mvarCPUSpeed = FormatHertz(CDbl(Info.Item("CurrentClockSpeed")) * 1000000#)
 				
 			Next Item
-			Query.Dispose()
 		Catch
 			mvarCPUAddressWidth = ""
 			mvarCPUDescription = ""
@@ -212,22 +213,27 @@ Partial Friend Class frmMain
 			mvarCPUName = ""
 			mvarCPUSocket = ""
 			mvarCPUSpeed = ""
+		Finally
+			If Not Items Is Nothing Then Items.Dispose()
+			If Not Query Is Nothing Then Query.Dispose()
 		End Try
 		
 	End Sub
 	
 	Private Function GetCPULoadPercentage() As Integer()
 		Dim i As Integer
-		Dim Query As ManagementObjectSearcher
+		Dim Query As ManagementObjectSearcher = Nothing
 		Dim Result As SelectQuery
 		Dim Item As ManagementObject
+		Dim Items As ManagementObjectCollection = Nothing
 		Dim res() As Integer
 		
 		Try
 			Result = New SelectQuery("Win32_Processor")
 			Query = New ManagementObjectSearcher(Result)
 			res = Nothing
-			For Each Item In Query.Get()
+			Items = Query.Get()
+			For Each Item In Items
 				Info = Item
                 System.Windows.Forms.Application.DoEvents()
                 ' The array grows by one slot per processor and stays Nothing if the query returns
@@ -236,7 +242,6 @@ Partial Friend Class frmMain
                 res(i) = CInt(Info.Item("LoadPercentage"))
                 i = i + 1
 			Next Item
-			Query.Dispose()
 			If Not res Is Nothing Then
 				Return res
 			Else
@@ -244,6 +249,9 @@ Partial Friend Class frmMain
 			End If
 		Catch
 			Return Nothing
+		Finally
+			If Not Items Is Nothing Then Items.Dispose()
+			If Not Query Is Nothing Then Query.Dispose()
 		End Try
 	End Function
 	

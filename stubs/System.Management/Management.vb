@@ -31,6 +31,8 @@ Namespace System.Management
 	End Class
 
 	Public Class ManagementObjectCollection
+		Implements IDisposable
+
 		Private ReadOnly items As List(Of ManagementBaseObject)
 
 		Friend Sub New(ByVal items As List(Of ManagementBaseObject))
@@ -40,6 +42,9 @@ Namespace System.Management
 		Public Function GetEnumerator() As ManagementObjectEnumerator
 			Return New ManagementObjectEnumerator(items)
 		End Function
+
+		Public Sub Dispose() Implements IDisposable.Dispose
+		End Sub
 
 		Public Class ManagementObjectEnumerator
 			Implements IDisposable
