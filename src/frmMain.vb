@@ -37,7 +37,6 @@ Partial Friend Class frmMain
 	Private mintPercentUsedPage As Integer
 	Private mintPercentUsed As Integer
 
-	Dim Info As ManagementObject
 	Private mvarCPUAddressWidth As String
 	Private mvarCPUDescription As String
 	Private mvarCPUFSBSpeed As String
@@ -173,9 +172,8 @@ Partial Friend Class frmMain
 	Private Sub GetCPUInfo()
 		Dim Query As ManagementObjectSearcher = Nothing
 		Dim Result As SelectQuery
-		Dim Item As ManagementObject
+		Dim Info As ManagementObject
 		Dim Items As ManagementObjectCollection = Nothing
-		Dim n As String = ""
 		
 		Try
 			Result = New SelectQuery("Win32_Processor")
@@ -184,8 +182,7 @@ Partial Friend Class frmMain
 			' Each processor overwrites the fields, so with several processors the last one
 			' returned is what gets displayed.
 			Items = Query.Get()
-			For Each Item In Items
-				Info = Item
+			For Each Info In Items
 				System.Windows.Forms.Application.DoEvents()
 				
 				mvarCPUAddressWidth = CStr(Info.Item("AddressWidth")) & " bit"
@@ -202,7 +199,7 @@ Partial Friend Class frmMain
 				mvarCPUSocket = CStr(Info.Item("SocketDesignation"))
 				mvarCPUSpeed = FormatHertz(CDbl(Info.Item("CurrentClockSpeed")) * 1000000#)
 				
-			Next Item
+			Next Info
 		Catch
 			mvarCPUAddressWidth = ""
 			mvarCPUDescription = ""
@@ -224,7 +221,7 @@ Partial Friend Class frmMain
 		Dim i As Integer
 		Dim Query As ManagementObjectSearcher = Nothing
 		Dim Result As SelectQuery
-		Dim Item As ManagementObject
+		Dim Info As ManagementObject
 		Dim Items As ManagementObjectCollection = Nothing
 		Dim res() As Integer
 		
@@ -233,15 +230,14 @@ Partial Friend Class frmMain
 			Query = New ManagementObjectSearcher(Result)
 			res = Nothing
 			Items = Query.Get()
-			For Each Item In Items
-				Info = Item
+			For Each Info In Items
                 System.Windows.Forms.Application.DoEvents()
                 ' The array grows by one slot per processor and stays Nothing if the query returns
                 ' none.
                 ReDim Preserve res(i)
                 res(i) = CInt(Info.Item("LoadPercentage"))
                 i = i + 1
-			Next Item
+			Next Info
 			If Not res Is Nothing Then
 				Return res
 			Else
