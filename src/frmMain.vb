@@ -238,11 +238,7 @@ Partial Friend Class frmMain
                 res(i) = CInt(Info.Item("LoadPercentage"))
                 i = i + 1
 			Next Info
-			If Not res Is Nothing Then
-				Return res
-			Else
-				Return Nothing
-			End If
+			Return res
 		Catch
 			Return Nothing
 		Finally
