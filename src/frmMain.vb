@@ -95,8 +95,8 @@ Partial Friend Class frmMain
 		mullAvailPage = memoryInfo.ullAvailPageFile
 
 		' Math.Round rounds halves to even. 3 GB free of 8 GB is 37.5, which becomes 38.
-		mintPercentFree = CInt(System.Math.Round(CDbl(CDbl(mullAvailRAM) / CDbl(mullTotalRAM) * 100#)))
-		mintPercentUsedPage = CInt(System.Math.Round(CDbl(CDbl(mullTotalPage - mullAvailPage) / CDbl(mullTotalPage) * 100#)))
+		mintPercentFree = CInt(System.Math.Round(CDbl(mullAvailRAM) / CDbl(mullTotalRAM) * 100#))
+		mintPercentUsedPage = CInt(System.Math.Round(CDbl(mullTotalPage - mullAvailPage) / CDbl(mullTotalPage) * 100#))
 
 		' Used is derived from the rounded free value, so the two percentages always add up to
 		' 100.
