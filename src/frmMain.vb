@@ -108,7 +108,7 @@ Partial Friend Class frmMain
 		txtTotalPage.Text = FormatBytes(mullTotalPage)
 		txtAvailPage.Text = FormatBytes(mullAvailPage)
 		txtPercentFree.Text = CStr(mintPercentFree) & " %"
-		txtPercentUsed.Text = CStr(100 - mintPercentFree) & " %"
+		txtPercentUsed.Text = CStr(mintPercentUsed) & " %"
 		txtUsed.Text = FormatBytes(mullTotalRAM - mullAvailRAM)
 		
 		Select Case mintPercentFree
