@@ -170,18 +170,18 @@ Partial Friend Class frmMain
 	End Sub
 	
 	Private Sub GetCPUInfo()
-		Dim Query As ManagementObjectSearcher = Nothing
-		Dim Result As SelectQuery
+		Dim Searcher As ManagementObjectSearcher = Nothing
+		Dim Query As SelectQuery
 		Dim Info As ManagementObject
 		Dim Items As ManagementObjectCollection = Nothing
 		
 		Try
-			Result = New SelectQuery("Win32_Processor")
-			Query = New ManagementObjectSearcher(Result)
+			Query = New SelectQuery("Win32_Processor")
+			Searcher = New ManagementObjectSearcher(Query)
 			
 			' Each processor overwrites the fields, so with several processors the last one
 			' returned is what gets displayed.
-			Items = Query.Get()
+			Items = Searcher.Get()
 			For Each Info In Items
 				System.Windows.Forms.Application.DoEvents()
 				
@@ -212,24 +212,24 @@ Partial Friend Class frmMain
 			mvarCPUSpeed = ""
 		Finally
 			If Not Items Is Nothing Then Items.Dispose()
-			If Not Query Is Nothing Then Query.Dispose()
+			If Not Searcher Is Nothing Then Searcher.Dispose()
 		End Try
 		
 	End Sub
 	
 	Private Function GetCPULoadPercentage() As Integer()
 		Dim i As Integer
-		Dim Query As ManagementObjectSearcher = Nothing
-		Dim Result As SelectQuery
+		Dim Searcher As ManagementObjectSearcher = Nothing
+		Dim Query As SelectQuery
 		Dim Info As ManagementObject
 		Dim Items As ManagementObjectCollection = Nothing
 		Dim res() As Integer
 		
 		Try
-			Result = New SelectQuery("Win32_Processor")
-			Query = New ManagementObjectSearcher(Result)
+			Query = New SelectQuery("Win32_Processor")
+			Searcher = New ManagementObjectSearcher(Query)
 			res = Nothing
-			Items = Query.Get()
+			Items = Searcher.Get()
 			For Each Info In Items
                 System.Windows.Forms.Application.DoEvents()
                 ' The array grows by one slot per processor and stays Nothing if the query returns
@@ -243,7 +243,7 @@ Partial Friend Class frmMain
 			Return Nothing
 		Finally
 			If Not Items Is Nothing Then Items.Dispose()
-			If Not Query Is Nothing Then Query.Dispose()
+			If Not Searcher Is Nothing Then Searcher.Dispose()
 		End Try
 	End Function
 	
