@@ -161,9 +161,9 @@ Partial Friend Class frmMain
 			' processor, the meter keeps its last reading.
 			Dim loads() As Integer = GetCPULoadPercentage()
 			If Not loads Is Nothing Then
-				Dim lpper As Integer = loads(0)
-				lblSpeed.Text = " " & CStr(lpper) & "%"
-				mtrSpeed.Height = CInt((100 - lpper) / 100# * 185#)
+				Dim load As Integer = loads(0)
+				lblSpeed.Text = " " & CStr(load) & "%"
+				mtrSpeed.Height = CInt((100 - load) / 100# * 185#)
 			End If
 		End If
         System.Windows.Forms.Application.DoEvents()
